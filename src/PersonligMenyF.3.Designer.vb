@@ -1,0 +1,4 @@
+Partial Class PersonligMenyF
+    Inherits System.Windows.Forms.Form
+
+End Class
