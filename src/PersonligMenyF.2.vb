@@ -133,6 +133,54 @@ Partial Public Class PersonligMenyF
 
     End Sub
 
+    ' A choice box shows or hides its button: OLF01CB the button OLF01B.
+    Private Sub Valruta_CheckedChanged(sender As Object, e As EventArgs) Handles OLFStartCB.CheckedChanged, OLF01CB.CheckedChanged, OLF02CB.CheckedChanged, OLF03CB.CheckedChanged, OLF04CB.CheckedChanged, OLF05CB.CheckedChanged, OLF06CB.CheckedChanged, OLF07CB.CheckedChanged, OLF08CB.CheckedChanged, OLF09CB.CheckedChanged,
+            REDStartCB.CheckedChanged, RED01CB.CheckedChanged, RED02CB.CheckedChanged, RED03CB.CheckedChanged, RED04CB.CheckedChanged, RED05CB.CheckedChanged, CALStartCB.CheckedChanged, RECStartCB.CheckedChanged, REC01CB.CheckedChanged, REC02CB.CheckedChanged,
+            LABStartCB.CheckedChanged, LAB01CB.CheckedChanged, LAB02CB.CheckedChanged, LAB03CB.CheckedChanged, LAB04CB.CheckedChanged, LAB05CB.CheckedChanged
+        Dim valruta As CheckBox = sender
+        Controls(Strings.Left(valruta.Name, Len(valruta.Name) - 2) & "B").Visible = valruta.Checked
+    End Sub
+
+    Private Sub NyB_Click(sender As Object, e As EventArgs) Handles NyB.Click
+        ShowCheckboxes()
+    End Sub
+
+    ' The user's saved menu: one PersMenyReg column a choice box, named as the box without "CB".
+    ' A user with no saved menu gets every button.
+    Sub getPersMenu(kod As String)
+        Dim anslutning As New OdbcConnection("DSN=" & odbcsourcer & "; Database=" & databasnamn & ";Uid=v2000;Pwd=" & odbclosen)
+        anslutning.Open()
+        Dim kommando As New OdbcCommand("SELECT * FROM PersMenyReg WHERE UserID = ?", anslutning)
+        kommando.Parameters.AddWithValue("@UserId", If(kod, ""))
+        Dim läsare As OdbcDataReader = kommando.ExecuteReader(CommandBehavior.CloseConnection)
+        Dim sparad As Boolean = läsare.Read()
+        For Each valruta As CheckBox In Controls.OfType(Of CheckBox)()
+            valruta.Checked = Not sparad OrElse läsare(Strings.Left(valruta.Name, Len(valruta.Name) - 2))
+            Valruta_CheckedChanged(valruta, EventArgs.Empty)
+        Next
+        anslutning.Close()
+    End Sub
+
+    Private Sub SparaB_Click(sender As Object, e As EventArgs) Handles SparaB.Click
+        Dim anslutning As New OdbcConnection("DSN=" & odbcsourcer & "; Database=" & databasnamn & ";Uid=v2000;Pwd=" & odbclosen)
+        anslutning.Open()
+        Dim kommando As New OdbcCommand("DELETE FROM PersMenyReg WHERE UserID = ?", anslutning)
+        kommando.Parameters.AddWithValue("@UserId", UserIDdL.Text)
+        kommando.ExecuteNonQuery()
+
+        Dim kolumner As String = "UserID"
+        Dim varden As String = "?"
+        For Each valruta As CheckBox In Controls.OfType(Of CheckBox)()
+            kolumner &= ", " & Strings.Left(valruta.Name, Len(valruta.Name) - 2)
+            varden &= ", ?"
+            kommando.Parameters.AddWithValue("@" & valruta.Name, valruta.Checked)
+        Next
+        kommando.CommandText = "INSERT INTO PersMenyReg (" & kolumner & ") VALUES (" & varden & ")"
+        kommando.ExecuteNonQuery()
+        anslutning.Close()
+        DoljCheckboxes()
+    End Sub
+
     Private Sub Label18_Click(sender As Object, e As EventArgs) Handles Label18.Click
         DoljCheckboxes()
 

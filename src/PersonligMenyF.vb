@@ -6,7 +6,7 @@ Partial Public Class PersonligMenyF
     ''' Sets up the menu for the logged-in user: centres the form, shows admin controls only for
     ''' full permission, and fills the company, login and module-version labels.
     ''' </summary>
-    Private Sub PersonligMenyF_Load(sender As Object, e As EventArgs)
+    Private Sub PersonligMenyF_Load(sender As Object, e As EventArgs) Handles MyBase.Load
 
         Dim Localdelstr As String
         Dim gul As Boolean = False
@@ -91,7 +91,7 @@ Partial Public Class PersonligMenyF
     End Sub
 
 
-    Private Sub TestB_Click(sender As Object, e As EventArgs)
+    Private Sub TestB_Click(sender As Object, e As EventArgs) Handles OLFStartB.Click
         Dim p As New System.Diagnostics.ProcessStartInfo
 
         ' A bare file name is found relative to the current directory, unlike Button1dd_Click,
@@ -106,7 +106,7 @@ Partial Public Class PersonligMenyF
 
     End Sub
 
-    Private Sub Button1_Click(sender As Object, e As EventArgs)
+    Private Sub Button1_Click(sender As Object, e As EventArgs) Handles OLF04B.Click
 
         Dim p As New System.Diagnostics.ProcessStartInfo
 
@@ -122,7 +122,7 @@ Partial Public Class PersonligMenyF
         System.Diagnostics.Process.Start(sokvag & "DradariaOLFnet.exe")
     End Sub
 
-    Private Sub Button2_Click(sender As Object, e As EventArgs)
+    Private Sub Button2_Click(sender As Object, e As EventArgs) Handles OLF07B.Click
 
         Dim p As New System.Diagnostics.ProcessStartInfo
 
@@ -134,12 +134,12 @@ Partial Public Class PersonligMenyF
 
     End Sub
 
-    Private Sub Button44_Click(sender As Object, e As EventArgs)
+    Private Sub Button44_Click(sender As Object, e As EventArgs) Handles RECStartB.Click
 
 
         Dim p As New System.Diagnostics.ProcessStartInfo
 
-        p.FileName = "DradariaRECEPTnet.exe "
+        p.FileName = "DradariaRECEPTnet.exe"
 
 
         p.Arguments = "/Typ PMN" & " " & "/DBID " & KlientID & " " & "/DB" & " " & databasnamn & " " & "/UserID" & " " & userIDd & " " & "/UserLosen" & " " & Userpassword & " " & "/ODBC" & " " & "" & odbcsourcer & " " & "/Target Startmeny "
@@ -147,6 +147,26 @@ Partial Public Class PersonligMenyF
 
         System.Diagnostics.Process.Start(p)
 
+    End Sub
+
+    Private Sub CALStartB_Click(sender As Object, e As EventArgs) Handles CALStartB.Click
+        Dim myprogram As New ProcessStartInfo
+
+        myprogram.FileName = "DradariaCalender.exe"
+        myprogram.Arguments = "/Typ PMN" & " " & "/DBID" & " " & KlientID & " " & "/DB" & " " & databasnamn & " " & "/UserID" & " " & userIDd & " " & "/UserLosen" & " " & Userpassword & " " & "/ODBC" & " " & odbcsourcer & " " & "/Target" & " " & "Startmeny"
+        System.Diagnostics.Process.Start(myprogram)
+    End Sub
+
+    Private Sub REC02B_Click(sender As Object, e As EventArgs) Handles REC02B.Click
+        Dim myprogram As New ProcessStartInfo
+
+        myprogram.FileName = "DradariaRECEPTnet.exe"
+        myprogram.Arguments = "/Typ PMN" & " " & "/DBID" & " " & KlientID & " " & "/DB" & " " & databasnamn & " " & "/UserID" & " " & userIDd & " " & "/UserLosen" & " " & Userpassword & " " & "/ODBC" & " " & odbcsourcer & " " & "/Target" & " " & "OmtappningOrderF"
+        System.Diagnostics.Process.Start(myprogram)
+    End Sub
+
+    Private Sub AvslutaK_Click(sender As Object, e As EventArgs) Handles AvslutaK.Click
+        Close()
     End Sub
 
 End Class

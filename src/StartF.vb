@@ -54,7 +54,7 @@ Public Class StartF
         Else
 
 
-            My.Computer.FileSystem.WriteAllText(sokvag & "MENYVersion.cfg", "MENYversion=" & vernr & Space(40) & vbCrLf, False)
+            My.Computer.FileSystem.WriteAllText(sokvag & "MENYVersion.cfg", "MENYversion=" & mversion & Space(40) & vbCrLf, False)
             dummy = laslokal2("MENYDirekt.cfg")
             If franPM <> "Ja" Then
                 If dummy = "Ja" Then
@@ -363,20 +363,6 @@ L0:
         If Microsoft.VisualBasic.Left(rad, 3) = "PMN" Then PMNFinns = "Ja"
         Return kollfin
     End Function
-    Function BLANKBORT(blankkoll As String)
-        On Error Resume Next
-        For i As Integer = 1 To 50
-            If Len(blankkoll) > 0 Then
-                If Asc(Microsoft.VisualBasic.Right(blankkoll, 1)) < 33 Then
-                    blankkoll = Microsoft.VisualBasic.Left(blankkoll, Len(blankkoll) - 1)
-                End If
-                If Asc(Microsoft.VisualBasic.Left(blankkoll, 1)) < 33 Then
-                    blankkoll = Microsoft.VisualBasic.Right(blankkoll, Len(blankkoll) - 1)
-                End If
-            End If
-        Next
-        Return (blankkoll)
-    End Function
     Function checkping(pinghost)
 
 
@@ -637,7 +623,7 @@ L0:
             If CalVersion < senasteCAL Then
 
                 Dim remoteFile As String = "ftp://ftp.appserver.example/appserver.example/downloads/DradariaCALENDER.exe"
-                Dim localFile As String = IO.Path.Combine(sokvag, "DradariaCALENDER.exe")
+                Dim localFile As String = IO.Path.Combine(sokvag, "DradariaCalender.exe")
 
                 DownloadFileFromFtp(remoteFile, localFile, "ftpuser", ftplosen)
 
@@ -670,7 +656,7 @@ L0:
             If LABVersion < senasteLAB Then
 
                 Dim remoteFile As String = "ftp://ftp.appserver.example/appserver.example/downloads/DradariaLAB.exe"
-                Dim localFile As String = IO.Path.Combine(sokvag, "DradariaLAB.exe")
+                Dim localFile As String = IO.Path.Combine(sokvag, "DradariaLab.exe")
 
                 DownloadFileFromFtp(remoteFile, localFile, "ftpuser", ftplosen)
 
@@ -699,7 +685,7 @@ L0:
             RECEPTB.Location = New Point(178, buttonposit)
             buttonposit += 52
 
-            RECEPTVersion = laslokal2("ReceptVersion.cfg")
+            RECEPTVersion = laslokal2("RECEPTVersion.cfg")
 
             If RECEPTVersion < senasteRECEPT Then
 
@@ -771,7 +757,7 @@ L0:
             If LONVersion < SenasteLON Then
 
                 Dim remoteFile As String = "ftp://ftp.appserver.example/appserver.example/downloads/DradariaLonNet.exe"
-                Dim localFile As String = IO.Path.Combine(sokvag, "DradariaLonNet.exe")
+                Dim localFile As String = IO.Path.Combine(sokvag, "DradariaLONnet.exe")
 
                 DownloadFileFromFtp(remoteFile, localFile, "ftpuser", ftplosen)
 

@@ -1,0 +1,19 @@
+Public Class BehörighetNyF
+    ' BehorReg in the grid; the command builder writes the grid's changes back by the key UserID.
+    Dim adapter As Odbc.OdbcDataAdapter
+    Dim behorreg As New DataTable
+
+    Private Sub BehörighetNyF_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+        Dim konstr As String = "DSN=" & odbcsourcer & "; Database=" & databasnamn & ";Uid=v2000;Pwd=" & odbclosen
+        adapter = New Odbc.OdbcDataAdapter("SELECT * FROM BehorReg", konstr)
+        Dim byggare As New Odbc.OdbcCommandBuilder(adapter)
+        adapter.Fill(behorreg)
+        BehorRegDGV.DataSource = behorreg
+    End Sub
+
+    Private Sub SparaB_Click(sender As Object, e As EventArgs) Handles SparaB.Click
+        BehorRegDGV.EndEdit()
+        adapter.Update(behorreg)
+    End Sub
+
+End Class
