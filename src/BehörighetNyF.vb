@@ -8,6 +8,10 @@ Public Class BehörighetNyF
         adapter = New Odbc.OdbcDataAdapter("SELECT * FROM BehorReg", konstr)
         Dim byggare As New Odbc.OdbcCommandBuilder(adapter)
         adapter.Fill(behorreg)
+        ' A user added in the grid has the permissions that are not ticked off, not NULL.
+        For Each kolumn As DataColumn In behorreg.Columns
+            If kolumn.DataType Is GetType(Boolean) Then kolumn.DefaultValue = False
+        Next
         BehorRegDGV.DataSource = behorreg
     End Sub
 

@@ -7,7 +7,7 @@ stubs=$(cd "$(dirname "$0")" && pwd)
 run="$stubs/run"
 
 # SQL Server: the schema and the sample data.
-mariadb-admin ping >/dev/null 2>&1 || service mariadb start
+(exec 3<>/dev/tcp/127.0.0.1/1433) 2>/dev/null || service mariadb restart
 mariadb < "$stubs/../db/schema.sql"
 mariadb < "$stubs/sample-data.sql"
 

@@ -63,6 +63,11 @@ Friend Module Hjalp
         Assert.Equal(0, p.ExitCode)
     End Sub
 
+    ' The company database as the sample data has it, whatever earlier runs saved.
+    Sub SampleData()
+        Sql("DELETE FROM DradariaDemo.BehorReg; DELETE FROM DradariaDemo.PersMenyReg;" & vbLf & "source " & IO.Path.Combine(Stubs, "sample-data.sql"))
+    End Sub
+
     Function OpenForm(Of T As Form)() As T
         Return Application.OpenForms.OfType(Of T)().FirstOrDefault()
     End Function

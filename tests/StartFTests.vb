@@ -80,11 +80,12 @@ Public Class StartFTests
     Sub SelfUpdate_NewerPelbeDorFetchesItAndStartsTheUpdater()
         NewFolder("OLF")
         Sql("UPDATE SiteInfo.ProgramVersionReg SET aktuellversion = '20991231a' WHERE Programnamn = 'PelbeDor'")
-        Try
-            Show()
-        Finally
-            Sql("UPDATE SiteInfo.ProgramVersionReg SET aktuellversion = '20260511b' WHERE Programnamn = 'PelbeDor'")
-        End Try
+        ' The program itself, since its Application.Exit would end the message loops of the tests.
+        Dim program As Process = Process.Start(New ProcessStartInfo("mono", "PelbeDor.exe") With {.UseShellExecute = False, .WorkingDirectory = Folder})
+        Dim slutade As Boolean = program.WaitForExit(60000)
+        If Not slutade Then program.Kill()
+        Sql("UPDATE SiteInfo.ProgramVersionReg SET aktuellversion = '20260511b' WHERE Programnamn = 'PelbeDor'")
+        Assert.True(slutade)
         Assert.Equal("PelbeDor", IO.File.ReadAllText(Folder & "Updatefile.txt").Trim())
         Assert.True(IO.File.Exists(Folder & "PelbeDorTemp.exe"))
         Assert.Equal({"DradariaUpdater.exe "}, Started(1))
@@ -110,9 +111,10 @@ Public Class StartFTests
             Dim start As StartF = Show()
             knappar(start)(i).PerformClick()
             Assert.True(start.IsDisposed)
+            Started(i + 1)
         Next
         Assert.Equal({"DradariaOLFnet.exe ", "DradariaREDnet.exe ", "DradariaLONnet.exe ", "DradariaRECEPTnet.exe ", "VMedlemsreg.exe ",
-                      "VReceptResearch.exe ", "DradariaLab.exe ", "DradariaCalender.exe "}, Started(8).OrderBy(Function(r) Array.IndexOf(Modules, r)))
+                      "VReceptResearch.exe ", "DradariaLab.exe ", "DradariaCalender.exe "}, Started(8))
         Dim sista As StartF = Show()
         sista.Button1.PerformClick()
         Assert.True(sista.IsDisposed)
