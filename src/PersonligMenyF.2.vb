@@ -156,6 +156,7 @@ Partial Public Class PersonligMenyF
         Dim sparad As Boolean = läsare.Read()
         For Each valruta As CheckBox In Controls.OfType(Of CheckBox)()
             valruta.Checked = Not sparad OrElse läsare(Strings.Left(valruta.Name, Len(valruta.Name) - 2))
+            ' The button too, where the box already stood so and CheckedChanged does not come.
             Valruta_CheckedChanged(valruta, EventArgs.Empty)
         Next
         anslutning.Close()
@@ -168,6 +169,7 @@ Partial Public Class PersonligMenyF
         kommando.Parameters.AddWithValue("@UserId", UserIDdL.Text)
         kommando.ExecuteNonQuery()
 
+        ' The insert keeps the UserID parameter of the delete as its first.
         Dim kolumner As String = "UserID"
         Dim varden As String = "?"
         For Each valruta As CheckBox In Controls.OfType(Of CheckBox)()

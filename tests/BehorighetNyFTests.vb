@@ -9,6 +9,7 @@ Public Class BehorighetNyFTests
 
     Sub Dispose() Implements IDisposable.Dispose
         CloseForms()
+        SampleData()
     End Sub
 
     <Fact>

@@ -9,6 +9,7 @@ Public Class ForetagTests
 
     Sub Dispose() Implements IDisposable.Dispose
         CloseForms()
+        SampleData()
     End Sub
 
     <Fact>

@@ -63,7 +63,7 @@ Friend Module Hjalp
         Assert.Equal(0, p.ExitCode)
     End Sub
 
-    ' The company database as the sample data has it, whatever earlier runs saved.
+    ' The company database as the sample data has it, before and after a test that uses it.
     Sub SampleData()
         Sql("DELETE FROM DradariaDemo.BehorReg; DELETE FROM DradariaDemo.PersMenyReg;" & vbLf & "source " & IO.Path.Combine(Stubs, "sample-data.sql"))
     End Sub

@@ -9,6 +9,7 @@ Public Class PersonligMenyFTests
 
     Sub Dispose() Implements IDisposable.Dispose
         CloseForms()
+        SampleData()
     End Sub
 
     Function Knappar(meny As PersonligMenyF) As IEnumerable(Of Button)
