@@ -24,6 +24,7 @@ Partial Class BehörighetNyF
     Private Sub InitializeComponent()
         Me.BehorRegDGV = New System.Windows.Forms.DataGridView()
         Me.SparaB = New System.Windows.Forms.Button()
+        Me.NyB = New System.Windows.Forms.Button()
         CType(Me.BehorRegDGV, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.SuspendLayout()
         '
@@ -32,6 +33,7 @@ Partial Class BehörighetNyF
         Me.BehorRegDGV.Anchor = CType((((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Bottom) _
             Or System.Windows.Forms.AnchorStyles.Left) _
             Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.BehorRegDGV.AllowUserToAddRows = False
         Me.BehorRegDGV.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.BehorRegDGV.Location = New System.Drawing.Point(12, 12)
         Me.BehorRegDGV.Name = "BehorRegDGV"
@@ -48,11 +50,22 @@ Partial Class BehörighetNyF
         Me.SparaB.Text = "Spara"
         Me.SparaB.UseVisualStyleBackColor = True
         '
+        'NyB
+        '
+        Me.NyB.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.NyB.Location = New System.Drawing.Point(776, 505)
+        Me.NyB.Name = "NyB"
+        Me.NyB.Size = New System.Drawing.Size(95, 25)
+        Me.NyB.TabIndex = 2
+        Me.NyB.Text = "Ny användare"
+        Me.NyB.UseVisualStyleBackColor = True
+        '
         'BehörighetNyF
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
         Me.ClientSize = New System.Drawing.Size(984, 542)
+        Me.Controls.Add(Me.NyB)
         Me.Controls.Add(Me.SparaB)
         Me.Controls.Add(Me.BehorRegDGV)
         Me.Name = "BehörighetNyF"
@@ -63,4 +76,5 @@ Partial Class BehörighetNyF
     End Sub
     Friend WithEvents BehorRegDGV As System.Windows.Forms.DataGridView
     Friend WithEvents SparaB As System.Windows.Forms.Button
+    Friend WithEvents NyB As System.Windows.Forms.Button
 End Class

@@ -20,4 +20,14 @@ Public Class BehörighetNyF
         adapter.Update(behorreg)
     End Sub
 
+    ' A new user is a new row of the table (the grid's own new row fails under Mono), filled in the grid.
+    Private Sub NyB_Click(sender As Object, e As EventArgs) Handles NyB.Click
+        Dim ny As DataRow = behorreg.NewRow()
+        behorreg.Rows.Add(ny)
+        For Each rad As DataGridViewRow In BehorRegDGV.Rows
+            If rad.DataBoundItem.Row Is ny Then BehorRegDGV.CurrentCell = rad.Cells("UserID")
+        Next
+        BehorRegDGV.Focus()
+    End Sub
+
 End Class

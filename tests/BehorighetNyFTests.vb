@@ -20,12 +20,12 @@ Public Class BehorighetNyFTests
         Dim register As BehörighetNyF = OpenForm(Of BehörighetNyF)()
         Dim tabell As DataTable = register.BehorRegDGV.DataSource
         tabell.Select("UserID = 'lena'")(0)("TotCal") = True
-        Dim ny As DataRow = tabell.NewRow()
-        ny("UserID") = "nyanv"
-        ny("Usernamn") = "Ny Användare"
-        ny("UserPassword") = "ny1"
-        ny("TotRed") = True
-        tabell.Rows.Add(ny)
+        register.NyB.PerformClick()
+        Dim ny As DataGridViewRow = register.BehorRegDGV.CurrentRow
+        ny.Cells("UserID").Value = "nyanv"
+        ny.Cells("Usernamn").Value = "Ny Användare"
+        ny.Cells("UserPassword").Value = "ny1"
+        ny.Cells("TotRed").Value = True
         register.SparaB.PerformClick()
 
         Assert.Equal("Ja", meny.GetNewBehorighet("nyanv"))
