@@ -86,13 +86,19 @@ Public Class PelbeDorF
         sql = sqlquer
         cmd = New SqlCommand(sql, conn)
         cmd.Parameters.AddWithValue("@kod", kod)
-        conn.Open()
-        myReader = cmd.ExecuteReader()
-        Do While myReader.Read()
-            hamptaversion = myReader.GetString(1)
-        Loop
-        myReader.Close()
-        conn.Close()
+        Try
+            conn.Open()
+            myReader = cmd.ExecuteReader()
+            Do While myReader.Read()
+                hamptaversion = myReader.GetString(1)
+            Loop
+            myReader.Close()
+        Catch E As Exception
+            Console.WriteLine("The version could not be read:")
+            Console.WriteLine(E.Message)
+        Finally
+            conn.Close()
+        End Try
     End Function
 
 
@@ -166,33 +172,37 @@ Public Class PelbeDorF
         If REDFinns = "Ja" Then
             REDVersion = laslokal2("REDVersion.cfg")
             If REDVersion < senasteRED Then
-                rfn = "ftp://ftp.downloads.example/downloads/DradariaREDnet.exe"
-                lfn = sokvag & "\DradariaREDnet.exe"
-                Dim request As FtpWebRequest = WebRequest.Create(rfn)
-                Console.WriteLine("Downloading: " & rfn)
-                request.Credentials = New NetworkCredential("<ftp-user>", "<ftp-password>")
-                request.KeepAlive = False
-                request.UseBinary = True
-                request.Method = WebRequestMethods.Ftp.DownloadFile
-                Using response As FtpWebResponse = request.GetResponse()
-                    Using responseStream As Stream = response.GetResponseStream()
-                        Using fs As New FileStream(lfn, FileMode.Create)
-                            Dim buffer(2047) As Byte
-                            Dim read = 0
-                            Do
-                                read = responseStream.Read(buffer, 0, buffer.Length)
-                                fs.Write(buffer, 0, read)
-                                Console.Write(".")
-                            Loop While read <> 0
-                            responseStream.Close()
+                Try
+                    rfn = "ftp://ftp.downloads.example/downloads/DradariaREDnet.exe"
+                    lfn = sokvag & "\DradariaREDnet.exe"
+                    Dim request As FtpWebRequest = WebRequest.Create(rfn)
+                    Console.WriteLine("Downloading: " & rfn)
+                    request.Credentials = New NetworkCredential("<ftp-user>", "<ftp-password>")
+                    request.KeepAlive = False
+                    request.UseBinary = True
+                    request.Method = WebRequestMethods.Ftp.DownloadFile
+                    Using response As FtpWebResponse = request.GetResponse()
+                        Using responseStream As Stream = response.GetResponseStream()
+                            Using fs As New FileStream(lfn, FileMode.Create)
+                                Dim buffer(2047) As Byte
+                                Dim read = 0
+                                Do
+                                    read = responseStream.Read(buffer, 0, buffer.Length)
+                                    fs.Write(buffer, 0, read)
+                                    Console.Write(".")
+                                Loop While read <> 0
+                                responseStream.Close()
 
-                            fs.Flush()
-                            fs.Close()
+                                fs.Flush()
+                                fs.Close()
+                            End Using
+                            responseStream.Close()
                         End Using
-                        responseStream.Close()
                     End Using
-                End Using
-                MessageBox.Show("DradariaRED uppdateringen utfört!" & " OBS: För att verifiera uppdatering ska man öppna RED programmet!!")
+                    MessageBox.Show("DradariaRED uppdateringen utfört!" & " OBS: För att verifiera uppdatering ska man öppna RED programmet!!")
+                Catch ex As Exception
+                    MessageBox.Show("Fel vid uppdatering av DradariaRED:" & vbCrLf & ex.Message)
+                End Try
             End If
         Else
             REDB.Visible = False

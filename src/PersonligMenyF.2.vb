@@ -425,7 +425,7 @@ Partial Public Class PersonligMenyF
             REDStartB.Enabled = False
         End If
 
-        If TotCal = True Then
+        If TotCal = True Or MaxBehorighet = True Then
             CALStartB.Enabled = True
         End If
 
@@ -474,7 +474,7 @@ Partial Public Class PersonligMenyF
         End If
 
 
-        If TotOLF = True Then
+        If TotOLF = True Or MaxBehorighet = True Then
             OLFStartB.Enabled = True
             OLF01B.Enabled = True
             OLF02B.Enabled = True
@@ -492,10 +492,10 @@ Partial Public Class PersonligMenyF
         End If
 
         If MOLFKundres = True Then
-            OLF02B.Enabled = True
+            OLF03B.Enabled = True
         End If
         If MOLFProdreg = True Then
-            OLF03B.Enabled = True
+            OLF02B.Enabled = True
         End If
         If MOLFOrderFakt = True Then
             OLF04B.Enabled = True
@@ -515,7 +515,7 @@ Partial Public Class PersonligMenyF
             LABStartB.Enabled = True
         End If
         If BOLFBegProdpriser = True Then
-            OLF03B.Enabled = True
+            OLF02B.Enabled = True
         End If
         If BOLFAnkomnstKontroll = True Then
             OLF07B.Enabled = True

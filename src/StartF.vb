@@ -247,6 +247,7 @@ Public Class StartF
         End If
 
 L0:
+        If Err.Number <> 0 Then MessageBox.Show("Fel vid kontroll eller uppdatering av VReceptResearch:" & vbCrLf & Err.Description)
     End Sub
     Sub PMNkoll()
         On Error GoTo L0
@@ -300,7 +301,7 @@ L0:
 
         Dim schuldaccessTIME As Object
 
-        schuldaccessTIME = "99999999"
+        schuldaccessTIME = ""
         On Error GoTo L0
         sqlstring = "Select * FROM ProgramVersionReg"
         sqlstring &= " WHERE "
@@ -325,6 +326,7 @@ L0:
 
         objConnecton.Close()
 L0:
+        If objConnecton IsNot Nothing Then objConnecton.Close()
         Return schuldaccessTIME
 
     End Function
@@ -409,7 +411,12 @@ L0:
 
         My.Computer.FileSystem.WriteAllText(sokvag & "Updatefile.txt", "PelbeDor" & vbCrLf, False)
 
-        GetProgram("PelbeDor")
+        Try
+            GetProgram("PelbeDor")
+        Catch ex As Exception
+            MessageBox.Show("Fel vid uppdatering av PelbeDor:" & vbCrLf & ex.Message)
+            Exit Sub
+        End Try
         Dim baseDir As String = AppDomain.CurrentDomain.BaseDirectory()
         Dim updaterPath As String = IO.Path.Combine(baseDir, "DradariaUpdater.exe")
 
@@ -508,6 +515,7 @@ L0:
         MessageBox.Show("DradariaUpdater nedladdad!")
         Exit Sub
 L0:
+        MessageBox.Show("Fel vid nedladdning av DradariaUpdater:" & vbCrLf & Err.Description)
         Me.Close()
 
     End Sub
@@ -578,7 +586,7 @@ L0:
         Try
             If REDFinns <> "Ja" Then
                 REDB.Visible = False
-                VOLFUP.Visible = False
+                DradariaREDnetUP.Visible = False
                 Return
             End If
 

@@ -39,11 +39,18 @@ Public Class PersonligMenyFTests
     <Fact>
     Sub Permissions_FollowTheUsersFlagsAndRedRefusesWithoutThem()
         NewFolder("PMN")
+        Sql("UPDATE DradariaDemo.BehorReg SET MOLFKundres = 1 WHERE UserID = 'lena'")
         Dim meny As PersonligMenyF = LogIn("lena", "lena1")
         Assert.True(meny.LABStartB.Enabled And meny.LAB05B.Enabled And meny.RECStartB.Enabled And meny.REC02B.Enabled)
-        Assert.True(meny.OLF01B.Enabled And meny.OLF04B.Enabled)
+        Assert.True(meny.OLF01B.Enabled And meny.OLF04B.Enabled And meny.OLF03B.Enabled)
         Assert.False(meny.OLFStartB.Enabled Or meny.OLF02B.Enabled Or meny.OLF07B.Enabled Or meny.CALStartB.Enabled)
         Assert.False(meny.REDStartB.Enabled Or meny.RED01B.Enabled)
+        ' The product-price permission gives the product register (OLF02B), not the customer ledger.
+        MDlib.MOLFKundres = False
+        MDlib.BOLFBegProdpriser = True
+        meny.Huvud.PerformClick()
+        Assert.True(meny.OLF02B.Enabled)
+        Assert.False(meny.OLF03B.Enabled)
 
         meny.RED01B.Enabled = True
         Using boxes As New MessageBoxes
@@ -102,6 +109,9 @@ Public Class PersonligMenyFTests
         Assert.True(meny.LABStartB.Enabled)
         Assert.False(meny.LAB05B.Visible)
         Assert.True(meny.LAB04B.Visible)
+        ' Back to the admin, whose MaxBehorighet enables every button again.
+        meny.UserIDCB.SelectedItem = "admin"
+        Assert.True(meny.OLFStartB.Enabled And meny.OLF09B.Enabled And meny.CALStartB.Enabled)
     End Sub
 
     <Fact>

@@ -59,7 +59,7 @@ Public Class StartFTests
 
     <Fact>
     Sub ModuleUpdate_FetchesOlderAndMissingModulesUnderTheirProgramNames()
-        NewFolder("OLF", "LON", "REC", "LAB", "CAL")
+        NewFolder("OLF", "LON", "REC", "MED", "LAB", "CAL")
         IO.File.WriteAllText(Folder & "OLFVersion.cfg", "OLFversion=20200101")
         IO.File.Delete(Folder & "LONVersion.cfg")
         IO.File.Delete(Folder & "LABVersion.cfg")
@@ -67,11 +67,14 @@ Public Class StartFTests
         For Each program As String In Modules
             If program <> "DradariaUpdater" Then IO.File.Delete(Folder & program & ".exe")
         Next
+        ' A module that ProgramVersionReg does not know has no newer version.
+        Sql("DELETE FROM SiteInfo.ProgramVersionReg WHERE Programnamn = 'DradariaMED'")
         Dim start As StartF = Show()
+        Sql("INSERT INTO SiteInfo.ProgramVersionReg VALUES ('DradariaMED', '20260501')")
         Assert.Equal("Uppdaterat: OLF, LON, LAB, CAL, ", start.UppdateringL.Text)
         Assert.True(IO.File.Exists(Folder & "DradariaOLFnet.exe") And IO.File.Exists(Folder & "DradariaLONnet.exe") And
                     IO.File.Exists(Folder & "DradariaLab.exe") And IO.File.Exists(Folder & "DradariaCalender.exe"))
-        Assert.False(IO.File.Exists(Folder & "DradariaRECEPTnet.exe"))
+        Assert.False(IO.File.Exists(Folder & "DradariaRECEPTnet.exe") Or IO.File.Exists(Folder & "VMedlemsreg.exe"))
         Assert.StartsWith("OLFversion=20260501 ", IO.File.ReadAllText(Folder & "OLFVersion.cfg"))
         Assert.StartsWith("LABversion=20260501 ", IO.File.ReadAllText(Folder & "LABVersion.cfg"))
     End Sub
@@ -90,6 +93,25 @@ Public Class StartFTests
         Assert.True(IO.File.Exists(Folder & "PelbeDorTemp.exe"))
         Assert.Equal({"DradariaUpdater.exe "}, Started(1))
         Assert.False(IO.File.Exists(Folder & "MENYVersion.cfg"))
+    End Sub
+
+    <Fact>
+    Sub SelfUpdate_FailedDownloadIsToldAndStartsNoUpdater()
+        NewFolder("OLF")
+        Dim server As String = IO.Path.Combine(Stubs, "run", "ftp", "appserver.example", "downloads", "PelbeDor.exe")
+        IO.File.Move(server, server & ".av")
+        Sql("UPDATE SiteInfo.ProgramVersionReg SET aktuellversion = '20991231a' WHERE Programnamn = 'PelbeDor'")
+        Try
+            Using boxes As New MessageBoxes
+                Show()
+                Assert.Equal(1, boxes.Shown)
+            End Using
+        Finally
+            Sql("UPDATE SiteInfo.ProgramVersionReg SET aktuellversion = '20260511b' WHERE Programnamn = 'PelbeDor'")
+            IO.File.Move(server & ".av", server)
+        End Try
+        Threading.Thread.Sleep(1000)
+        Assert.Empty(Started(0))
     End Sub
 
     <Fact>
