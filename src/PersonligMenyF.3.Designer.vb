@@ -1,4 +1,0 @@
-Partial Class PersonligMenyF
-    Inherits System.Windows.Forms.Form
-
-End Class
