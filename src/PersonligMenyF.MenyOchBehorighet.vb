@@ -5,7 +5,7 @@ Partial Public Class PersonligMenyF
     Inherits Form
 
     Sub DoljCheckboxes()
-        OLFStartCB.visible = False
+        OLFStartCB.Visible = False
         OLF01CB.Visible = False
         OLF02CB.Visible = False
         OLF03CB.Visible = False
@@ -71,7 +71,7 @@ Partial Public Class PersonligMenyF
     End Sub
 
     Sub ShowCheckboxes()
-        OLFStartCB.visible = True
+        OLFStartCB.Visible = True
         OLF01CB.Visible = True
         OLF02CB.Visible = True
         OLF03CB.Visible = True
@@ -556,7 +556,6 @@ Partial Public Class PersonligMenyF
         ' Läsning och utskrift
         Dim kommando As OdbcCommand
         Dim läsare As OdbcDataReader
-        Dim i As Integer
 
         Res = " "
 
@@ -565,7 +564,6 @@ Partial Public Class PersonligMenyF
 
         kommando = New OdbcCommand(sqlk, anslutning)
         läsare = kommando.ExecuteReader(CommandBehavior.CloseConnection)
-        i = 1
         If läsare.HasRows Then
 
             UserIDCB.DataSource = Nothing
@@ -573,7 +571,6 @@ Partial Public Class PersonligMenyF
 
             Do While läsare.Read
                 UserIDCB.Items.Add(Nullhantering(läsare("UserID"), "S"))
-                i += 1
             Loop
         End If
 
@@ -613,14 +610,12 @@ Partial Public Class PersonligMenyF
         ' Läsning och utskrift
         Dim kommando As OdbcCommand
         Dim läsare As OdbcDataReader
-        Dim i As Integer
 
         Res = ""
 
         kommando = New OdbcCommand(sqlk, anslutning)
         kommando.Parameters.AddWithValue("@UserId", If(kod, ""))
         läsare = kommando.ExecuteReader(CommandBehavior.CloseConnection)
-        i = 1
         If läsare.HasRows Then
 
             Do While läsare.Read
@@ -628,8 +623,6 @@ Partial Public Class PersonligMenyF
                 UserIDdL.Text = Nullhantering(läsare("UserID"), "S")
                 UserNamnL.Text = Nullhantering(läsare("Usernamn"), "S")
                 UserpasswordL.Text = Nullhantering(läsare("UserPassword"), "S")
-
-                i += 1
             Loop
         End If
 
@@ -660,14 +653,12 @@ Partial Public Class PersonligMenyF
         ' Läsning och utskrift
         Dim kommando As OdbcCommand
         Dim läsare As OdbcDataReader
-        Dim i As Integer
 
         Res = ""
 
         kommando = New OdbcCommand(sqlk, anslutning)
         kommando.Parameters.AddWithValue("@UserId", If(kod, ""))
         läsare = kommando.ExecuteReader(CommandBehavior.CloseConnection)
-        i = 1
         If Not läsare.HasRows Then
 
             MaxBehorighet = False
@@ -720,7 +711,6 @@ Partial Public Class PersonligMenyF
                 BOLFAnkomnstKontroll = (läsare("BOLFAnkomnstKontroll"))
                 BCalEndastVisning = (läsare("BCalEndastVisning"))
 
-                i += 1
                 Res = "Ja"
             Loop
         End If

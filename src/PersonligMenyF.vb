@@ -8,19 +8,13 @@ Partial Public Class PersonligMenyF
     ''' </summary>
     Private Sub PersonligMenyF_Load(sender As Object, e As EventArgs) Handles MyBase.Load
 
-        Dim Localdelstr As String
-        Dim gul As Boolean = False
-
-        ' Centres on the primary screen's working area, which excludes the taskbar. For example, a
-        ' working height of 1040 and a form height of 600 gives Top = 220.
+        ' Centres on the primary screen's working area, which excludes the taskbar.
         Dim AppRect As Drawing.Rectangle = Screen.PrimaryScreen.WorkingArea
         Top = (AppRect.Height / 2) - (Height / 2)
         Left = (AppRect.Width / 2) - (Width / 2)
 
-        ' The user-selection and permission controls are shown only when this is True.
-        gul = MaxBehorighet
-
-        If gul = True Then
+        ' The user-selection and permission controls are shown only to a user with MaxBehorighet.
+        If MaxBehorighet = True Then
             UserIDCB.Visible = True
             NyB.Visible = True
             Label2.Visible = True
@@ -43,8 +37,6 @@ Partial Public Class PersonligMenyF
         databas.Text = "Databasnamn:" & databasnamn
         Gnamn.Text = Firmanamn
         ForetagsnamnL.Text = Firmanamn
-
-        Localdelstr = odbcsourcer
 
 
         UserNamnL.Text = username
@@ -91,7 +83,7 @@ Partial Public Class PersonligMenyF
     End Sub
 
 
-    Private Sub TestB_Click(sender As Object, e As EventArgs) Handles OLFStartB.Click
+    Private Sub OLFStartB_Click(sender As Object, e As EventArgs) Handles OLFStartB.Click
         Dim p As New System.Diagnostics.ProcessStartInfo
 
         ' A bare file name is found relative to the current directory, unlike Button1dd_Click,
@@ -106,7 +98,7 @@ Partial Public Class PersonligMenyF
 
     End Sub
 
-    Private Sub Button1_Click(sender As Object, e As EventArgs) Handles OLF04B.Click
+    Private Sub OLF04B_Click(sender As Object, e As EventArgs) Handles OLF04B.Click
 
         Dim p As New System.Diagnostics.ProcessStartInfo
 
@@ -122,7 +114,7 @@ Partial Public Class PersonligMenyF
         System.Diagnostics.Process.Start(sokvag & "DradariaOLFnet.exe")
     End Sub
 
-    Private Sub Button2_Click(sender As Object, e As EventArgs) Handles OLF07B.Click
+    Private Sub OLF07B_Click(sender As Object, e As EventArgs) Handles OLF07B.Click
 
         Dim p As New System.Diagnostics.ProcessStartInfo
 
@@ -134,7 +126,7 @@ Partial Public Class PersonligMenyF
 
     End Sub
 
-    Private Sub Button44_Click(sender As Object, e As EventArgs) Handles RECStartB.Click
+    Private Sub RECStartB_Click(sender As Object, e As EventArgs) Handles RECStartB.Click
 
 
         Dim p As New System.Diagnostics.ProcessStartInfo
