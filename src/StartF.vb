@@ -21,8 +21,8 @@ Public Class StartF
     Dim sqllosen As String
     Dim ftplosen As String
     Dim CALFinns As String
-    Dim dummy As String
-    Dim timedummy As String
+    Dim direkt As String
+    Dim senasteTimestamp As String
     Dim rfn As String
     Dim lfn As String
     Dim senasteOLF As String
@@ -55,9 +55,9 @@ Public Class StartF
 
 
             My.Computer.FileSystem.WriteAllText(sokvag & "MENYVersion.cfg", "MENYversion=" & mversion & Space(40) & vbCrLf, False)
-            dummy = laslokal2("MENYDirekt.cfg")
+            direkt = laslokal2("MENYDirekt.cfg")
             If franPM <> "Ja" Then
-                If dummy = "Ja" Then
+                If direkt = "Ja" Then
                     DirektPMCB.Checked = True
                     Foretag.Show()
                     Close()
@@ -265,16 +265,16 @@ L0:
 
 
     Function laslokal2(progr As String)
-        Dim dummy As Object
-        dummy = ""
+        Dim varde As Object
+        varde = ""
         Try
 
             ' Create an instance of StreamReader to read from a file.
             Dim sr As StreamReader = New StreamReader(sokvag + progr)
             Dim line As String
             line = sr.ReadLine()
-            dummy = Microsoft.VisualBasic.Right(line, Len(line) - InStr(line, "="))
-            dummy = BLANKBORT(dummy)
+            varde = Microsoft.VisualBasic.Right(line, Len(line) - InStr(line, "="))
+            varde = BLANKBORT(varde)
             sr.Close()
 
         Catch E As Exception
@@ -282,7 +282,7 @@ L0:
             Console.WriteLine("The file could not be read:")
             Console.WriteLine(E.Message)
         End Try
-        Return dummy
+        Return varde
     End Function
     Function parserad2(rad As String)
         If Microsoft.VisualBasic.Left(rad, 10) = "OLFversion" Then OLFVersion = BLANKBORT(Mid(rad, 12, 50))
@@ -299,9 +299,9 @@ L0:
     Function hamptaversion(kod As String)
         Dim sqlstring As String
 
-        Dim schuldaccessTIME As Object
+        Dim aktuellversion As Object
 
-        schuldaccessTIME = ""
+        aktuellversion = ""
         On Error GoTo L0
         sqlstring = "Select * FROM ProgramVersionReg"
         sqlstring &= " WHERE "
@@ -311,23 +311,23 @@ L0:
 
         Dim connectionstr As String = "Provider=SQLOLEDB;Data Source=sql.appserver.example,1433;Network Library=DBMSSOCN;Initial Catalog=SiteInfo;User ID=Menu;Password=" & sqllosen & ";"
 
-        Dim objConnecton As New  _
+        Dim objConnection As New  _
             OleDbConnection(connectionstr)
-        Dim cmd As New OleDbCommand(sqlstring, objConnecton)
+        Dim cmd As New OleDbCommand(sqlstring, objConnection)
         cmd.Parameters.AddWithValue("?", kod)
         Dim dtr As OleDbDataReader
 
-        objConnecton.Open()
+        objConnection.Open()
         dtr = cmd.ExecuteReader()
         While dtr.Read
-            schuldaccessTIME = (dtr("aktuellversion"))
+            aktuellversion = dtr("aktuellversion")
         End While
         dtr.Close()
 
-        objConnecton.Close()
+        objConnection.Close()
 L0:
-        If objConnecton IsNot Nothing Then objConnecton.Close()
-        Return schuldaccessTIME
+        If objConnection IsNot Nothing Then objConnection.Close()
+        Return aktuellversion
 
     End Function
 
@@ -340,7 +340,7 @@ L0:
             Do
                 ' Read line from input file.
                 line = sr.ReadLine()
-                Dim vardump As String = parserad(line)
+                parserad(line)
 
             Loop Until line Is Nothing
             sr.Close()
@@ -353,7 +353,6 @@ L0:
 
 
     Function parserad(rad As String)
-        Dim kollfin As Object = "JA"
         If Microsoft.VisualBasic.Left(rad, 3) = "OLF" Then OLFFinns = "Ja"
         If Microsoft.VisualBasic.Left(rad, 3) = "RED" Then REDFinns = "Ja"
         If Microsoft.VisualBasic.Left(rad, 3) = "LON" Then LONFinns = "Ja"
@@ -363,7 +362,7 @@ L0:
         If Microsoft.VisualBasic.Left(rad, 3) = "LAB" Then LABFinns = "Ja"
         If Microsoft.VisualBasic.Left(rad, 3) = "CAL" Then CALFinns = "Ja"
         If Microsoft.VisualBasic.Left(rad, 3) = "PMN" Then PMNFinns = "Ja"
-        Return kollfin
+        Return "JA"
     End Function
     Function checkping(pinghost)
 
@@ -399,13 +398,13 @@ L0:
 
     Function Gettimestamp()
         Gettimestamp = CStr(DateTime.Now.Ticks)
-        Do While Gettimestamp <= timedummy
+        Do While Gettimestamp <= senasteTimestamp
             Gettimestamp = CStr(DateTime.Now.Ticks)
-            If Gettimestamp > timedummy Then Exit Do
+            If Gettimestamp > senasteTimestamp Then Exit Do
         Loop
 
 
-        timedummy = Gettimestamp
+        senasteTimestamp = Gettimestamp
     End Function
     Sub StartUpdateAndExit()
 
