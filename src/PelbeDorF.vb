@@ -34,7 +34,7 @@ Public Class PelbeDorF
         Cursor = Cursors.WaitCursor
         today = Format(Now(), "yyyy-MM-dd")
         mversion = "20170714a"
-        My.Computer.FileSystem.WriteAllText(sokvag & "MenyInfo.cfg", "MenyVersion=" & mversion & Space(40) & Chr(13) + Chr(10), False)
+        My.Computer.FileSystem.WriteAllText(sokvag & "MenyInfo.cfg", "MenyVersion=" & mversion & Space(40) & vbCrLf, False)
         ' Kolla om det finns lokala versioner
         laslokal()
         If OLFFinns = "Ja" Then
@@ -82,9 +82,7 @@ Public Class PelbeDorF
         sqlquer = "Select * FROM ProgramVersionReg"
         sqlquer = sqlquer & " WHERE "
         sqlquer = sqlquer & " Programnamn = @kod  "
-        Dim sql As String
-        sql = sqlquer
-        cmd = New SqlCommand(sql, conn)
+        cmd = New SqlCommand(sqlquer, conn)
         cmd.Parameters.AddWithValue("@kod", kod)
         Try
             conn.Open()
@@ -112,7 +110,7 @@ Public Class PelbeDorF
             ' of the file is reached.
             Do
                 rad = sr.ReadLine()
-                Dim varde As String = parserad(rad)
+                parserad(rad)
 
 
             Loop Until rad Is Nothing
@@ -164,8 +162,8 @@ Public Class PelbeDorF
 
 
     Sub sparamenyversion()
-        My.Computer.FileSystem.WriteAllText(sokvag & "MenyInfo.cfg", "MenyVersion=" & mversion & Space(40) & Chr(13) + Chr(10), False)
-        My.Computer.FileSystem.WriteAllText(sokvag & "MenyInfo.cfg", "Datum=" + today + Space(40) + Chr(13) + Chr(10), True)
+        My.Computer.FileSystem.WriteAllText(sokvag & "MenyInfo.cfg", "MenyVersion=" & mversion & Space(40) & vbCrLf, False)
+        My.Computer.FileSystem.WriteAllText(sokvag & "MenyInfo.cfg", "Datum=" + today + Space(40) + vbCrLf, True)
     End Sub
 
     Sub REDkoll()
